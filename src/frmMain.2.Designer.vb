@@ -1,0 +1,63 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents VisualStyleManager1 As Janus.Windows.Common.VisualStyleManager
+    Friend WithEvents grdRubrica As Janus.Windows.GridEX.GridEX
+    Friend WithEvents UiCommandBar1 As Janus.Windows.UI.CommandBars.UICommandBar
+    Friend WithEvents btnSend As Janus.Windows.EditControls.UIButton
+    Friend WithEvents grdA As Janus.Windows.GridEX.GridEX
+    Friend WithEvents RubricaLannobexDataSet As Rubrica.RubricaLannobexDataSet
+    Friend WithEvents TableAdapterManager As Rubrica.RubricaLannobexDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents CategoriaTableAdapter As Rubrica.RubricaLannobexDataSetTableAdapters.CategoriaTableAdapter
+    Friend WithEvents CategoriaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SottocategoriaTableAdapter As Rubrica.RubricaLannobexDataSetTableAdapters.SottocategoriaTableAdapter
+    Friend WithEvents SottoCategoriaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TipoPreferenzialeTableAdapter As Rubrica.RubricaLannobexDataSetTableAdapters.TipoPreferenzialeTableAdapter
+    Friend WithEvents TipoPreferenzialeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UiPanelManager1 As Janus.Windows.UI.Dock.UIPanelManager
+    Friend WithEvents uiMainPanel As Janus.Windows.UI.Dock.UIPanelGroup
+    Friend WithEvents uiRubrica As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiRubricaContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents uiEmailPanel As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiEmailPanelContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents UiOptions As Janus.Windows.UI.Dock.UIPanelGroup
+    Friend WithEvents btnLayout As Janus.Windows.EditControls.UIButton
+    Friend WithEvents uiEmailPanelCaptionContainer As Janus.Windows.UI.Dock.UIPanelCaptionContainer
+    Friend WithEvents uiComand As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiComandContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents btnEsporta As Janus.Windows.EditControls.UIButton
+    Friend WithEvents GridEXExporter1 As Janus.Windows.GridEX.Export.GridEXExporter
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents btnCampi As Janus.Windows.EditControls.UIButton
+    Friend WithEvents grdCCN As Janus.Windows.GridEX.GridEX
+    Friend WithEvents grdCC As Janus.Windows.GridEX.GridEX
+    Friend WithEvents TabRubrica As Janus.Windows.UI.Tab.UITab
+    Friend WithEvents uiTabPageRubrica As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents uiTabAzienda As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents Email_1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Fax_2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Fax_1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Telefono_2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Telefono_1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NazioneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ProvinciaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LocalitaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CAPTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Indirizzo_1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents IndirizzoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NominativoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WEBTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NoteTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AttivitaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Email_2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Codice_FiscaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Partita_IVATextBox As System.Windows.Forms.TextBox
+    Friend WithEvents uiTabPageGenerale As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents grdAziendaContatto As Janus.Windows.GridEX.GridEX
+    Friend WithEvents AziendeContattiBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AziendeContattiTableAdapter As Rubrica.RubricaLannobexDataSetTableAdapters.AziendeContattiTableAdapter
+    Friend WithEvents uiTabPageContatto As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents btnNuovaAzienda As Janus.Windows.EditControls.UIButton
+    Friend WithEvents Cellulare_1TextBox As System.Windows.Forms.TextBox
+
+End Class
