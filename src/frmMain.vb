@@ -53,4 +53,165 @@ Partial Public Class frmMain
     Friend WithEvents Cellulare_2TextBox As System.Windows.Forms.TextBox
     Friend WithEvents ContattoAziendeContattiBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Carica()
+        For Each grid As GridEX In New GridEX() {Me.grdA, Me.grdCC, Me.grdCCN}
+            Dim destinatari As New DataTable("Destinatari")
+            destinatari.Columns.Add("Nominativo")
+            destinatari.Columns.Add("Email")
+            grid.DataSource = destinatari
+        Next
+        For Each grid As GridEX In New GridEX() {Me.grdRubrica, Me.grdAziendaContatto}
+            If File.Exists(Me.FileLayout(grid)) Then
+                Using layout As New FileStream(Me.FileLayout(grid), FileMode.Open)
+                    grid.LoadLayoutFile(layout)
+                End Using
+            End If
+        Next
+    End Sub
+
+    Private Sub Carica()
+        Me.RubricaLannobexDataSet.Clear()
+        Me.AnagraficaTableAdapter.Fill(Me.RubricaLannobexDataSet.Anagrafica)
+        Me.ContattoTableAdapter.Fill(Me.RubricaLannobexDataSet.Contatto)
+        Me.AziendeContattiTableAdapter.Fill(Me.RubricaLannobexDataSet.AziendeContatti)
+        Me.PermessiTableAdapter.Fill(Me.RubricaLannobexDataSet.Permessi)
+        Me.CategoriaTableAdapter.Fill(Me.RubricaLannobexDataSet.Categoria)
+        Me.SottocategoriaTableAdapter.Fill(Me.RubricaLannobexDataSet.SottoCategoria)
+        Me.TipoPreferenzialeTableAdapter.Fill(Me.RubricaLannobexDataSet.TipoPreferenziale)
+    End Sub
+
+    Private Sub btnAggiorna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAggiorna.Click
+        Me.Carica()
+    End Sub
+
+    Private Sub NuovaAzienda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuovaAzienda.Click, btnNuovaAzienda.Click
+        Me.AnagraficaBindingSource.AddNew()
+        Me.TabRubrica.SelectedTab = Me.uiTabAzienda
+    End Sub
+
+    Private Sub SalvaAzienda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalvaAzienda.Click
+        Me.Validate()
+        Me.AnagraficaBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.RubricaLannobexDataSet)
+        ' The database deleted the contacts of the deleted companies along with them.
+        For Each contatto As DataRow In Me.RubricaLannobexDataSet.Contatto.Select(Nothing, Nothing, DataViewRowState.Deleted)
+            contatto.AcceptChanges()
+        Next
+    End Sub
+
+    Private Sub CancellaAzienda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancellaAzienda.Click
+        Me.AnagraficaBindingSource.RemoveCurrent()
+        Me.SalvaAzienda_Click(sender, e)
+    End Sub
+
+    Private Sub AddContattoDaZienda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddContattoDaZienda.Click
+        Dim contatto As DataRowView = CType(Me.ContattoDellAziendaBindingSource.AddNew(), DataRowView)
+        Me.ContattoDellAziendaBindingSource.EndEdit()
+        Me.ContattoBindingSource.Position = Me.ContattoBindingSource.Find("ID", contatto("ID"))
+        Me.TabRubrica.SelectedTab = Me.uiTabPageContatto
+    End Sub
+
+    Private Sub NuovoContatto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuovoContatto.Click
+        Me.ContattoBindingSource.AddNew()
+    End Sub
+
+    Private Sub SalvaContatto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalvaContatto.Click
+        Me.Validate()
+        Me.ContattoBindingSource.EndEdit()
+        Me.ContattoTableAdapter.Update(Me.RubricaLannobexDataSet.Contatto)
+    End Sub
+
+    Private Sub CancellaContatto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancellaContatto.Click
+        Me.ContattoBindingSource.RemoveCurrent()
+        Me.SalvaContatto_Click(sender, e)
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Me.AnagraficaBindingSource.Position = Me.AnagraficaBindingSource.Find("ID", CType(Me.ContattoBindingSource.Current, DataRowView)("IDCliente"))
+        Me.TabRubrica.SelectedTab = Me.uiTabAzienda
+    End Sub
+
+    Private Sub grdPermessi_RecordUpdated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grdPermessi.RecordAdded, grdPermessi.RecordUpdated, grdPermessi.RecordsDeleted
+        Me.PermessiBindingSource.EndEdit()
+        Me.PermessiTableAdapter.Update(Me.RubricaLannobexDataSet.Permessi)
+    End Sub
+
+    Private Function GrigliaCorrente() As GridEX
+        Return If(Me.TabRubrica.SelectedTab Is Me.uiTabPageGenerale, Me.grdAziendaContatto, Me.grdRubrica)
+    End Function
+
+    Private Sub btnEsporta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEsporta.Click
+        If Me.SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Return
+        Dim esportatore = If(Me.GrigliaCorrente() Is Me.grdAziendaContatto, Me.GridEXExporter2, Me.GridEXExporter1)
+        Using file As New FileStream(Me.SaveFileDialog1.FileName, FileMode.Create)
+            esportatore.Export(file)
+        End Using
+    End Sub
+
+    Private Sub btnCancellaMultipla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancellaMultipla.Click
+        For Each azienda As GridEXSelectedItem In Me.grdRubrica.SelectedItems
+            CType(azienda.GetRow().DataRow, DataRowView).Delete()
+        Next
+        Me.SalvaAzienda_Click(sender, e)
+    End Sub
+
+    Private Sub btnStampaSelez_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStampaSelez.Click
+        Dim aziende As DataTable = Me.RubricaLannobexDataSet.Anagrafica.Clone()
+        For Each azienda As GridEXSelectedItem In Me.grdRubrica.SelectedItems
+            aziende.ImportRow(CType(azienda.GetRow().DataRow, DataRowView).Row)
+        Next
+        Dim report As New ReportDocument()
+        report.Load(Path.Combine(System.Windows.Forms.Application.StartupPath, "Aziende.rpt"))
+        report.SetDataSource(aziende)
+        report.PrintToPrinter(1, False, 0, 0)
+    End Sub
+
+    Private Function FileLayout(ByVal grid As GridEX) As String
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Rubrica", grid.Name & ".layout")
+    End Function
+
+    Private Sub btnLayout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLayout.Click
+        Dim grid = Me.GrigliaCorrente()
+        Directory.CreateDirectory(Path.GetDirectoryName(Me.FileLayout(grid)))
+        Using layout As New FileStream(Me.FileLayout(grid), FileMode.Create)
+            grid.SaveLayoutFile(layout)
+        End Using
+    End Sub
+
+    Private Sub btnResetLayout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetLayout.Click
+        Dim grid = Me.GrigliaCorrente()
+        grid.CurrentLayout = If(grid.DesignTimeLayout, grid.Layouts(0))
+        File.Delete(Me.FileLayout(grid))
+    End Sub
+
+    Private Sub btnCampi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCampi.Click
+        Me.GrigliaCorrente().ShowFieldChooser()
+    End Sub
+
+    Private Sub grdRubrica_RowDrag(ByVal sender As System.Object, ByVal e As RowDragEventArgs) Handles grdRubrica.RowDrag, grdAziendaContatto.RowDrag
+        CType(sender, GridEX).DoDragDrop(New DataObject(e.Items(0).GetRow().DataRow), DragDropEffects.Copy)
+    End Sub
+
+    Private Sub grdA_DragEnter(ByVal sender As System.Object, ByVal e As DragEventArgs) Handles grdA.DragEnter, grdCC.DragEnter, grdCCN.DragEnter
+        If e.Data.GetDataPresent(GetType(DataRowView)) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    Private Sub grdA_DragDrop(ByVal sender As System.Object, ByVal e As DragEventArgs) Handles grdA.DragDrop, grdCC.DragDrop, grdCCN.DragDrop
+        Dim riga As DataRowView = CType(e.Data.GetData(GetType(DataRowView)), DataRowView)
+        CType(CType(sender, GridEX).DataSource, DataTable).Rows.Add(riga("Nominativo"), riga("Email_1"))
+    End Sub
+
+    Private Function Indirizzi(ByVal grid As GridEX) As String
+        Return String.Join(";", From destinatario As DataRow In CType(grid.DataSource, DataTable).Rows Select destinatario("Email"))
+    End Function
+
+    Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
+        Dim mail As MailItem = CType(New Microsoft.Office.Interop.Outlook.Application().CreateItem(OlItemType.olMailItem), MailItem)
+        mail.To = Me.Indirizzi(Me.grdA)
+        mail.CC = Me.Indirizzi(Me.grdCC)
+        mail.BCC = Me.Indirizzi(Me.grdCCN)
+        mail.Display()
+    End Sub
 End Class

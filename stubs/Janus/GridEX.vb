@@ -1,0 +1,298 @@
+' Stand-in for the Janus control suite (Janus.Windows.GridEX): GridEX is a DataGridView that shows
+' its DataSource's columns and rows as its Allow* properties and its layout say. A layout string
+' holds a line a column, in display order: key;caption;width;visible. Columns it leaves out are hidden.
+Imports System.ComponentModel
+
+Namespace Janus.Windows.GridEX
+
+    Public Enum InheritableBoolean
+        [Default]
+        [True]
+        [False]
+    End Enum
+
+    Public Enum BoundMode
+        Bound
+    End Enum
+
+    Public Enum FilterMode
+        Automatic
+    End Enum
+
+    Public Enum FilterRowButtonStyle
+        ConditionOperatorDropDown
+    End Enum
+
+    Public Enum VisualStyle
+        Office2007
+    End Enum
+
+    Public Class GridEXLayout
+        Public Property DataSource As Object
+        Public Property IsCurrentLayout As Boolean
+        Public Property Key As String
+        Public Property LayoutString As String
+    End Class
+
+    Public Class GridEXRow
+        Public ReadOnly Property DataRow As Object
+
+        Friend Sub New(dataRow As Object)
+            Me.DataRow = dataRow
+        End Sub
+    End Class
+
+    Public Class GridEXSelectedItem
+        Private ReadOnly _row As DataGridViewRow
+
+        Friend Sub New(row As DataGridViewRow)
+            _row = row
+        End Sub
+
+        Public Function GetRow() As GridEXRow
+            Return New GridEXRow(_row.DataBoundItem)
+        End Function
+    End Class
+
+    Public Class RowDragEventArgs
+        Inherits EventArgs
+
+        Public ReadOnly Property Items As GridEXSelectedItem()
+
+        Friend Sub New(items As GridEXSelectedItem())
+            Me.Items = items
+        End Sub
+    End Class
+
+    Public Class GridEX
+        Inherits DataGridView
+
+        Private _currentLayout As GridEXLayout
+        Private _dragStart As Point?
+
+        ''' <summary>A new row was committed: the user left it.</summary>
+        Public Event RecordAdded As EventHandler
+        ''' <summary>A changed row was committed: the user left it.</summary>
+        Public Event RecordUpdated As EventHandler
+        Public Event RecordsDeleted As EventHandler
+        Public Event RowDrag(sender As Object, e As RowDragEventArgs)
+
+        Public Sub New()
+            AllowUserToAddRows = False
+            AllowUserToDeleteRows = False
+            RowHeadersVisible = False
+            SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        End Sub
+
+        Public Property AllowAddNew As InheritableBoolean
+            Get
+                Return If(AllowUserToAddRows, InheritableBoolean.True, InheritableBoolean.False)
+            End Get
+            Set(value As InheritableBoolean)
+                AllowUserToAddRows = (value = InheritableBoolean.True)
+            End Set
+        End Property
+
+        Public Property AllowDelete As InheritableBoolean
+            Get
+                Return If(AllowUserToDeleteRows, InheritableBoolean.True, InheritableBoolean.False)
+            End Get
+            Set(value As InheritableBoolean)
+                AllowUserToDeleteRows = (value = InheritableBoolean.True)
+            End Set
+        End Property
+
+        Public Property AllowEdit As InheritableBoolean
+            Get
+                Return If([ReadOnly], InheritableBoolean.False, InheritableBoolean.True)
+            End Get
+            Set(value As InheritableBoolean)
+                [ReadOnly] = (value = InheritableBoolean.False)
+            End Set
+        End Property
+
+        Public Property AllowColumnDrag As Boolean
+            Get
+                Return AllowUserToOrderColumns
+            End Get
+            Set(value As Boolean)
+                AllowUserToOrderColumns = value
+            End Set
+        End Property
+
+        Public Property RowHeaders As InheritableBoolean
+            Get
+                Return If(RowHeadersVisible, InheritableBoolean.True, InheritableBoolean.False)
+            End Get
+            Set(value As InheritableBoolean)
+                RowHeadersVisible = (value = InheritableBoolean.True)
+            End Set
+        End Property
+
+        Public Property AllowRemoveColumns As InheritableBoolean
+        Public Property BoundMode As BoundMode
+        Public Property BuiltInTextsData As String
+        Public Property DesignTimeLayout As GridEXLayout
+        Public Property FilterMode As FilterMode
+        Public Property FilterRowButtonStyle As FilterRowButtonStyle
+        Public Property GroupByBoxVisible As Boolean
+        Public Property Hierarchical As Boolean
+        Public ReadOnly Property Layouts As New List(Of GridEXLayout)
+        Public Property VisualStyle As VisualStyle
+        Public Property VisualStyleManager As Common.VisualStyleManager
+
+        ''' <summary>The layout shown; until one is set, the designer's.</summary>
+        Public Property CurrentLayout As GridEXLayout
+            Get
+                Return If(_currentLayout, If(DesignTimeLayout, Layouts.FirstOrDefault(Function(l) l.IsCurrentLayout)))
+            End Get
+            Set(value As GridEXLayout)
+                _currentLayout = value
+                ApplyLayout()
+            End Set
+        End Property
+
+        Public ReadOnly Property SelectedItems As GridEXSelectedItem()
+            Get
+                Return (From r As DataGridViewRow In SelectedRows Where Not r.IsNewRow
+                        Select New GridEXSelectedItem(r)).ToArray()
+            End Get
+        End Property
+
+        Public Sub SaveLayoutFile(stream As Stream)
+            Using writer As New StreamWriter(stream)
+                writer.Write(String.Join(vbLf, From c As DataGridViewColumn In Columns Order By c.DisplayIndex
+                                               Select String.Join(";", c.Name, c.HeaderText, c.Width, c.Visible)))
+            End Using
+        End Sub
+
+        Public Sub LoadLayoutFile(stream As Stream)
+            Using reader As New StreamReader(stream)
+                CurrentLayout = New GridEXLayout With {.LayoutString = reader.ReadToEnd()}
+            End Using
+        End Sub
+
+        ''' <summary>A window listing the columns, where checking one shows it.</summary>
+        Public Sub ShowFieldChooser()
+            Dim columns = (From c As DataGridViewColumn In Me.Columns Order By c.DisplayIndex).ToArray()
+            Dim list As New CheckedListBox With {.Dock = DockStyle.Fill, .CheckOnClick = True}
+            For Each column In columns
+                list.Items.Add(column.HeaderText, column.Visible)
+            Next
+            AddHandler list.ItemCheck, Sub(s, e) columns(e.Index).Visible = (e.NewValue = CheckState.Checked)
+            Dim chooser As New Form With {.Text = "Campi", .Tag = Me, .Size = New Size(220, 320),
+                                          .FormBorderStyle = FormBorderStyle.SizableToolWindow}
+            chooser.Controls.Add(list)
+            chooser.Show(FindForm())
+        End Sub
+
+        Private Sub ApplyLayout()
+            Dim layout = CurrentLayout
+            If layout Is Nothing OrElse Columns.Count = 0 Then Return
+            For Each column As DataGridViewColumn In Columns
+                column.Visible = False
+                column.Tag = layout
+            Next
+            Dim order As New List(Of DataGridViewColumn)
+            For Each line In layout.LayoutString.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                Dim fields = line.Split(";"c)
+                Dim column = Columns(fields(0))
+                If column Is Nothing Then Continue For
+                column.HeaderText = fields(1)
+                column.Width = CInt(fields(2))
+                column.Visible = CBool(fields(3))
+                order.Add(column)
+            Next
+            order.AddRange(From c As DataGridViewColumn In Columns Where Not order.Contains(c))
+            For Each column In Enumerable.Reverse(order)
+                column.DisplayIndex = 0
+            Next
+        End Sub
+
+        Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
+            MyBase.OnDataBindingComplete(e)
+            If (From c As DataGridViewColumn In Columns Where c.Tag Is Nothing).Any() Then ApplyLayout()
+        End Sub
+
+        Protected Overrides Sub OnRowValidated(e As DataGridViewCellEventArgs)
+            MyBase.OnRowValidated(e)
+            Dim record = TryCast(Rows(e.RowIndex).DataBoundItem, DataRowView)
+            If record Is Nothing Then Return
+            record.EndEdit()
+            Select Case record.Row.RowState
+                Case DataRowState.Added
+                    RaiseEvent RecordAdded(Me, EventArgs.Empty)
+                Case DataRowState.Modified
+                    RaiseEvent RecordUpdated(Me, EventArgs.Empty)
+            End Select
+        End Sub
+
+        Protected Overrides Sub OnUserDeletedRow(e As DataGridViewRowEventArgs)
+            MyBase.OnUserDeletedRow(e)
+            RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            _dragStart = If(HitTest(e.X, e.Y).RowIndex >= 0, e.Location, CType(Nothing, Point?))
+        End Sub
+
+        Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+            MyBase.OnMouseMove(e)
+            If e.Button <> MouseButtons.Left OrElse Not _dragStart.HasValue Then Return
+            Dim area As New Rectangle(_dragStart.Value - New Size(SystemInformation.DragSize.Width \ 2, SystemInformation.DragSize.Height \ 2), SystemInformation.DragSize)
+            If area.Contains(e.Location) Then Return
+            _dragStart = Nothing
+            RaiseEvent RowDrag(Me, New RowDragEventArgs(SelectedItems))
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace Janus.Windows.GridEX.Export
+
+    ''' <summary>Writes a grid's visible columns and all its rows as a SpreadsheetML workbook.</summary>
+    Public Class GridEXExporter
+        Inherits Component
+
+        Private Const Spreadsheet = "urn:schemas-microsoft-com:office:spreadsheet"
+
+        Public Property GridEX As GridEX
+        Public Property IncludeChildTables As Boolean
+        Public Property IncludeCollapsedRows As Boolean
+
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Sub Export(stream As Stream)
+            Dim columns = (From c As DataGridViewColumn In GridEX.Columns Where c.Visible Order By c.DisplayIndex).ToArray()
+            Using writer = Xml.XmlWriter.Create(stream, New Xml.XmlWriterSettings With {.Indent = True})
+                writer.WriteProcessingInstruction("mso-application", "progid=""Excel.Sheet""")
+                writer.WriteStartElement("Workbook", Spreadsheet)
+                writer.WriteStartElement("Worksheet", Spreadsheet)
+                writer.WriteAttributeString("Name", Spreadsheet, GridEX.Name)
+                writer.WriteStartElement("Table", Spreadsheet)
+                WriteRow(writer, From c In columns Select c.HeaderText)
+                For Each row As DataGridViewRow In GridEX.Rows
+                    If Not row.IsNewRow Then WriteRow(writer, From c In columns Select Convert.ToString(row.Cells(c.Index).Value))
+                Next
+                writer.WriteEndDocument()
+            End Using
+        End Sub
+
+        Private Shared Sub WriteRow(writer As Xml.XmlWriter, values As IEnumerable(Of String))
+            writer.WriteStartElement("Row", Spreadsheet)
+            For Each value In values
+                writer.WriteStartElement("Cell", Spreadsheet)
+                writer.WriteStartElement("Data", Spreadsheet)
+                writer.WriteAttributeString("Type", Spreadsheet, "String")
+                writer.WriteString(value)
+                writer.WriteEndElement()
+                writer.WriteEndElement()
+            Next
+            writer.WriteEndElement()
+        End Sub
+    End Class
+
+End Namespace
