@@ -1275,7 +1275,7 @@ Partial Class frmMain
         '
         'Cellulare_2TextBox
         '
-        Me.Cellulare_2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AnagraficaBindingSource, "Cellulare_1", True))
+        Me.Cellulare_2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AnagraficaBindingSource, "Cellulare_2", True))
         Me.Cellulare_2TextBox.Location = New System.Drawing.Point(108, 418)
         Me.Cellulare_2TextBox.Name = "Cellulare_2TextBox"
         Me.Cellulare_2TextBox.Size = New System.Drawing.Size(250, 22)

@@ -92,7 +92,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub SalvaAzienda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalvaAzienda.Click
-        Me.Validate()
+        ' Mono's Validate leaves the active box's text unwritten; ValidateChildren writes it.
+        Me.ValidateChildren()
         Me.AnagraficaBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.RubricaLannobexDataSet)
         ' The database deleted the contacts of the deleted companies along with them.
@@ -106,9 +107,15 @@ Partial Public Class frmMain
         Me.SalvaAzienda_Click(sender, e)
     End Sub
 
+    Private Sub AnagraficaBindingSource_CurrentItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnagraficaBindingSource.CurrentItemChanged
+        ' Mono finds the contacts of the current company only when the relation is named anew.
+        Me.ContattoDellAziendaBindingSource.DataMember = "FK_Cliente_Contatto"
+    End Sub
+
     Private Sub AddContattoDaZienda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddContattoDaZienda.Click
-        Dim contatto As DataRowView = CType(Me.ContattoDellAziendaBindingSource.AddNew(), DataRowView)
-        Me.ContattoDellAziendaBindingSource.EndEdit()
+        Me.AnagraficaBindingSource.EndEdit()
+        Dim contatto As DataRowView = CType(Me.AnagraficaBindingSource.Current, DataRowView).CreateChildView("FK_Cliente_Contatto").AddNew()
+        contatto.EndEdit()
         Me.ContattoBindingSource.Position = Me.ContattoBindingSource.Find("ID", contatto("ID"))
         Me.TabRubrica.SelectedTab = Me.uiTabPageContatto
     End Sub
@@ -118,7 +125,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub SalvaContatto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalvaContatto.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.ContattoBindingSource.EndEdit()
         Me.ContattoTableAdapter.Update(Me.RubricaLannobexDataSet.Contatto)
     End Sub

@@ -29,6 +29,17 @@ Public MustInherit Class FormTest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Types into a box as a user would: the box is the active control.</summary>
+    Protected Sub Type(box As TextBox, text As String)
+        Dim page = box.Parent
+        While Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        form.TabRubrica.SelectedTab = CType(page, TabPage)
+        form.ActiveControl = box
+        box.Text = text
+    End Sub
+
     Protected Shared Function Execute(sql As String, ParamArray values As Object()) As Object
         Using db As New NpgsqlConnection(Connection)
             db.Open()

@@ -209,6 +209,26 @@ Namespace Janus.Windows.GridEX
             Next
         End Sub
 
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            Dim list = TryCast(DataSource, IBindingList)
+            If list IsNot Nothing Then
+                RemoveHandler list.ListChanged, AddressOf OnListChanged
+                AddHandler list.ListChanged, AddressOf OnListChanged
+            End If
+        End Sub
+
+        ''' <summary>Mono keeps the old columns when a bound list turns into one of other fields.</summary>
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType <> ListChangedType.Reset Then Return
+            Dim fields = ListBindingHelper.GetListItemProperties(DataSource)
+            If (From c As DataGridViewColumn In Columns Where fields.Find(c.DataPropertyName, False) Is Nothing).Any() Then
+                Dim source = DataSource
+                DataSource = Nothing
+                DataSource = source
+            End If
+        End Sub
+
         Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
             If (From c As DataGridViewColumn In Columns Where c.Tag Is Nothing).Any() Then ApplyLayout()
