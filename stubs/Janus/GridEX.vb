@@ -69,10 +69,10 @@ Namespace Janus.Windows.GridEX
 
         Private _currentLayout As GridEXLayout
         Private _dragStart As Point?
+        Private _table As DataTable
+        Private _raisingRecordEvent As Boolean
 
-        ''' <summary>A new row was committed: the user left it.</summary>
         Public Event RecordAdded As EventHandler
-        ''' <summary>A changed row was committed: the user left it.</summary>
         Public Event RecordUpdated As EventHandler
         Public Event RecordsDeleted As EventHandler
         Public Event RowDrag(sender As Object, e As RowDragEventArgs)
@@ -231,25 +231,38 @@ Namespace Janus.Windows.GridEX
 
         Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
+            WatchTable()
             If (From c As DataGridViewColumn In Columns Where c.Tag Is Nothing).Any() Then ApplyLayout()
         End Sub
 
-        Protected Overrides Sub OnRowValidated(e As DataGridViewCellEventArgs)
-            MyBase.OnRowValidated(e)
-            Dim record = TryCast(Rows(e.RowIndex).DataBoundItem, DataRowView)
-            If record Is Nothing Then Return
-            record.EndEdit()
-            Select Case record.Row.RowState
-                Case DataRowState.Added
-                    RaiseEvent RecordAdded(Me, EventArgs.Empty)
-                Case DataRowState.Modified
-                    RaiseEvent RecordUpdated(Me, EventArgs.Empty)
-            End Select
+        ''' <summary>The record events follow the rows committed to the bound table: the grid commits
+        ''' a row when the user leaves it. Changes made while a handler runs raise nothing.</summary>
+        Private Sub WatchTable()
+            Dim list = ListBindingHelper.GetList(DataSource)
+            If TypeOf list Is BindingSource Then list = CType(list, BindingSource).List
+            Dim table = TryCast(list, DataView)?.Table
+            If table Is _table Then Return
+            If _table IsNot Nothing Then
+                RemoveHandler _table.RowChanged, AddressOf OnRowChanged
+                RemoveHandler _table.RowDeleted, AddressOf OnRowChanged
+            End If
+            _table = table
+            If table IsNot Nothing Then
+                AddHandler table.RowChanged, AddressOf OnRowChanged
+                AddHandler table.RowDeleted, AddressOf OnRowChanged
+            End If
         End Sub
 
-        Protected Overrides Sub OnUserDeletedRow(e As DataGridViewRowEventArgs)
-            MyBase.OnUserDeletedRow(e)
-            RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+        Private Sub OnRowChanged(sender As Object, e As DataRowChangeEventArgs)
+            If _raisingRecordEvent Then Return
+            _raisingRecordEvent = True
+            Try
+                If e.Action = DataRowAction.Add AndAlso e.Row.RowState = DataRowState.Added Then RaiseEvent RecordAdded(Me, EventArgs.Empty)
+                If e.Action = DataRowAction.Change AndAlso e.Row.RowState = DataRowState.Modified Then RaiseEvent RecordUpdated(Me, EventArgs.Empty)
+                If e.Action = DataRowAction.Delete Then RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+            Finally
+                _raisingRecordEvent = False
+            End Try
         End Sub
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
