@@ -170,7 +170,7 @@ Partial Public Class frmMain
             aziende.ImportRow(CType(azienda.GetRow().DataRow, DataRowView).Row)
         Next
         Dim report As New ReportDocument()
-        report.Load(Path.Combine(System.Windows.Forms.Application.StartupPath, "Aziende.rpt"))
+        report.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Aziende.rpt"))
         report.SetDataSource(aziende)
         report.PrintToPrinter(1, False, 0, 0)
     End Sub

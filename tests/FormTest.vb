@@ -40,6 +40,18 @@ Public MustInherit Class FormTest
         box.Text = text
     End Sub
 
+    ''' <summary>Presses a button of the next dialog that opens, as a user would.</summary>
+    Protected Sub AnswerDialog(button As String)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   dialog.Controls.OfType(Of Button).Single(Function(b) b.Text = button).PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
+
     Protected Shared Function Execute(sql As String, ParamArray values As Object()) As Object
         Using db As New NpgsqlConnection(Connection)
             db.Open()
