@@ -7,9 +7,13 @@ Public MustInherit Class FormTest
     Protected Const Connection = "Host=localhost;Database=rubrica_test;Username=rubrica;Password=rubrica"
     Protected form As frmMain
 
+    ''' <summary>Where the saved layouts go while testing (Mono's application data folder).</summary>
+    Protected Shared ReadOnly Settings As String = Path.Combine(Path.GetTempPath(), "rubrica-tests")
+
     <OneTimeSetUp>
     Public Sub PointAtTestDatabase()
         Global.Rubrica.My.MySettings.Default("RubricaLannobexConnectionString") = Connection
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Settings)
     End Sub
 
     <SetUp>
