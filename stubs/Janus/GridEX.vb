@@ -253,7 +253,17 @@ Namespace Janus.Windows.GridEX
             End If
         End Sub
 
+        ''' <summary>Mono's DataGridView misses the first row added to an empty list while it shows
+        ''' its new row: bound anew, it shows them all.</summary>
+        Private Sub ShowMissedRows()
+            If Rows.Count - If(AllowUserToAddRows, 1, 0) >= BindingContext(DataSource, DataMember).Count Then Return
+            Dim source = DataSource
+            DataSource = Nothing
+            DataSource = source
+        End Sub
+
         Private Sub OnRowChanged(sender As Object, e As DataRowChangeEventArgs)
+            If e.Action = DataRowAction.Add AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf ShowMissedRows))
             If _raisingRecordEvent Then Return
             _raisingRecordEvent = True
             Try
