@@ -254,15 +254,14 @@ Namespace RubricaLannobexDataSetTableAdapters
         End Sub
     End Class
 
-    ''' <summary>Writes a data set's changes through the adapters it is given: new and changed rows
-    ''' parents first, as UpdateOrder says, then deleted rows children first.</summary>
+    ''' <summary>Writes a data set's changes through the adapters it is given: new, then changed rows
+    ''' parents first, then deleted rows children first.</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code")> _
     Partial Public Class TableAdapterManager
         Inherits Global.System.ComponentModel.Component
 
         Public Enum UpdateOrderOption
             InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
         End Enum
 
         Public Property UpdateOrder() As UpdateOrderOption
@@ -282,11 +281,8 @@ Namespace RubricaLannobexDataSetTableAdapters
                                         Tuple.Create(Of RubricaTableAdapter, DataTable)(Me.SottocategoriaTableAdapter, dataSet.SottoCategoria),
                                         Tuple.Create(Of RubricaTableAdapter, DataTable)(Me.TipoPreferenzialeTableAdapter, dataSet.TipoPreferenziale)}
                           Where pair.Item1 IsNot Nothing).ToArray()
-            Dim states = If(Me.UpdateOrder = UpdateOrderOption.InsertUpdateDelete,
-                            {DataViewRowState.Added, DataViewRowState.ModifiedCurrent},
-                            {DataViewRowState.ModifiedCurrent, DataViewRowState.Added})
             Dim result = 0
-            For Each state In states
+            For Each state In {DataViewRowState.Added, DataViewRowState.ModifiedCurrent}
                 For Each pair In tables
                     result += pair.Item1.Update(pair.Item2.Select(Nothing, Nothing, state))
                 Next

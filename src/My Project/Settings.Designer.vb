@@ -12,7 +12,6 @@ Namespace My
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
          Global.System.Configuration.DefaultSettingValueAttribute("Host=localhost;Database=rubrica;Username=rubrica;Password=rubrica")> _
         Public ReadOnly Property RubricaLannobexConnectionString() As String
             Get
