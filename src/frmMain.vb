@@ -87,7 +87,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub NuovaAzienda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuovaAzienda.Click, btnNuovaAzienda.Click
-        Me.AnagraficaBindingSource.AddNew()
+        ' Mono's AddNew leaves Position on the row that was current.
+        Me.AnagraficaBindingSource.Position = Me.AnagraficaBindingSource.IndexOf(Me.AnagraficaBindingSource.AddNew())
         Me.TabRubrica.SelectedTab = Me.uiTabAzienda
     End Sub
 
@@ -121,7 +122,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub NuovoContatto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuovoContatto.Click
-        Me.ContattoBindingSource.AddNew()
+        Me.ContattoBindingSource.Position = Me.ContattoBindingSource.IndexOf(Me.ContattoBindingSource.AddNew())
     End Sub
 
     Private Sub SalvaContatto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalvaContatto.Click

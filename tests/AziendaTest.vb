@@ -2,13 +2,16 @@ Public Class AziendaTest
     Inherits FormTest
 
     <Test>
-    Public Sub NuovaThenSalvaWritesTheCompany()
+    Public Sub NuovaThenSalvaWritesANewCompany()
+        AddCompany("Alfa Srl", "info@alfa.it")
+        AddCompany("Beta Spa", "info@beta.it")
         ShowForm()
         form.NuovaAzienda.PerformClick()
         Assert.That(form.TabRubrica.SelectedTab, [Is].SameAs(form.uiTabAzienda))
+        Assert.That(form.NominativoTextBox.Text, [Is].Empty)
         Type(form.NominativoTextBox, "Gamma Snc")
         form.SalvaAzienda.PerformClick()
-        Assert.That(Execute("SELECT ""Nominativo"" FROM ""Anagrafica"""), [Is].EqualTo("Gamma Snc"))
+        Assert.That(Execute("SELECT string_agg(""Nominativo"", ',' ORDER BY ""ID"") FROM ""Anagrafica"""), [Is].EqualTo("Alfa Srl,Beta Spa,Gamma Snc"))
     End Sub
 
     <Test>

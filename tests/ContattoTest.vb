@@ -2,13 +2,16 @@ Public Class ContattoTest
     Inherits FormTest
 
     <Test>
-    Public Sub NuovoThenSalvaWritesTheContact()
+    Public Sub NuovoThenSalvaWritesANewContact()
+        Dim alfa = AddCompany("Alfa Srl", "info@alfa.it")
+        AddContact(alfa, "Mario Rossi", "mario@alfa.it")
+        AddContact(alfa, "Anna Bianchi", "anna@alfa.it")
         ShowForm()
         form.NuovoContatto.PerformClick()
+        Assert.That(form.NominativoTextBox1.Text, [Is].Empty)
         Type(form.NominativoTextBox1, "Luca Verdi")
-        Type(form.Email_1TextBox1, "luca@example.org")
         form.SalvaContatto.PerformClick()
-        Assert.That(Execute("SELECT ""Nominativo"" || ' ' || ""Email_1"" FROM ""Contatto"""), [Is].EqualTo("Luca Verdi luca@example.org"))
+        Assert.That(Execute("SELECT string_agg(""Nominativo"", ',' ORDER BY ""ID"") FROM ""Contatto"""), [Is].EqualTo("Mario Rossi,Anna Bianchi,Luca Verdi"))
     End Sub
 
     <Test>
