@@ -14,7 +14,9 @@ Public Class EmailTest
         Dim dragged As New DataObject(form.grdRubrica.Rows(0).DataBoundItem)
         Dim drop As New DragEventArgs(dragged, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
         GetType(Control).GetMethod("OnDragDrop", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form.grdCC, {drop})
+        Application.DoEvents()
         Assert.That(Recipients(form.grdCC).Rows(0).ItemArray, [Is].EqualTo({"Alfa Srl", "info@alfa.it"}))
+        Assert.That((From r As DataGridViewRow In form.grdCC.Rows Select r.Cells("Nominativo").Value), [Is].EqualTo({"Alfa Srl", Nothing}))
     End Sub
 
     <Test>

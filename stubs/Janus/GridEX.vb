@@ -253,17 +253,22 @@ Namespace Janus.Windows.GridEX
             End If
         End Sub
 
-        ''' <summary>Mono's DataGridView misses the first row added to an empty list while it shows
-        ''' its new row: bound anew, it shows them all.</summary>
-        Private Sub ShowMissedRows()
-            If Rows.Count - If(AllowUserToAddRows, 1, 0) >= BindingContext(DataSource, DataMember).Count Then Return
-            Dim source = DataSource
-            DataSource = Nothing
-            DataSource = source
+        ''' <summary>Mono's DataGridView adds a row for each item that the list reports added, also for a new
+        ''' record that it already shows, when the record is committed: one row an item stays, the new-row
+        ''' line goes last, and the current cell stays on its item or on the new-row line.</summary>
+        Private Sub Resync()
+            Dim cell = CurrentCellAddress
+            Dim addNew = AllowUserToAddRows
+            AllowUserToAddRows = False
+            While Rows.Count > BindingContext(DataSource, DataMember).Count
+                Rows.RemoveAt(Rows.Count - 1)
+            End While
+            AllowUserToAddRows = addNew
+            If cell.Y >= 0 AndAlso Rows.Count > 0 AndAlso cell.Y <> CurrentCellAddress.Y Then CurrentCell = Rows(Math.Min(cell.Y, Rows.Count - 1)).Cells(cell.X)
         End Sub
 
         Private Sub OnRowChanged(sender As Object, e As DataRowChangeEventArgs)
-            If e.Action = DataRowAction.Add AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf ShowMissedRows))
+            If e.Action = DataRowAction.Add AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Resync))
             If _raisingRecordEvent Then Return
             _raisingRecordEvent = True
             Try
@@ -273,6 +278,29 @@ Namespace Janus.Windows.GridEX
             Finally
                 _raisingRecordEvent = False
             End Try
+        End Sub
+
+        ''' <summary>Mono's DataGridView starts a record as soon as its current cell reaches the new-row line,
+        ''' also while its rows are out of step with the list, and then loses its place among the rows. Here
+        ''' the line ends the edit of the row left behind, and typing in it starts the record.</summary>
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+            Dim manager = BindingContext(DataSource, DataMember)
+            If e.Row.Index <> manager.Count Then Return
+            manager.EndCurrentEdit()
+            ' Mono moves the list to its last item on the way, and the current cell with it.
+            If CurrentCellAddress.Y <> e.Row.Index Then CurrentCell = e.Row.Cells(CurrentCellAddress.X)
+        End Sub
+
+        ''' <summary>The new record takes the new-row line's place, and a new-row line goes below it.</summary>
+        Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
+            If e.RowIndex <> NewRowIndex Then
+                MyBase.OnCellBeginEdit(e)
+                Return
+            End If
+            e.Cancel = True
+            BindingContext(DataSource, DataMember).AddNew()
+            Resync()
+            BeginEdit(True)
         End Sub
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
