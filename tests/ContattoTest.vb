@@ -10,8 +10,10 @@ Public Class ContattoTest
         form.NuovoContatto.PerformClick()
         Assert.That(form.NominativoTextBox1.Text, [Is].Empty)
         Type(form.NominativoTextBox1, "Luca Verdi")
+        Type(form.Email_1TextBox1, "luca@example.org")
         form.SalvaContatto.PerformClick()
-        Assert.That(Execute("SELECT string_agg(""Nominativo"", ',' ORDER BY ""ID"") FROM ""Contatto"""), [Is].EqualTo("Mario Rossi,Anna Bianchi,Luca Verdi"))
+        Assert.That(Execute("SELECT string_agg(""Nominativo"" || ' ' || ""Email_1"", ',' ORDER BY ""ID"") FROM ""Contatto"""),
+                    [Is].EqualTo("Mario Rossi mario@alfa.it,Anna Bianchi anna@alfa.it,Luca Verdi luca@example.org"))
     End Sub
 
     <Test>
