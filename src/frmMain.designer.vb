@@ -1077,7 +1077,7 @@ Partial Class frmMain
         Me.FilterEditor2.ScrollMode = Janus.Windows.UI.Dock.ScrollMode.Automatic
         Me.FilterEditor2.ScrollStep = 15
         Me.FilterEditor2.Size = New System.Drawing.Size(786, 45)
-        Me.FilterEditor2.SourceControl = Me.grdAziendaContatto
+        Me.FilterEditor2.SourceControl = Me.grdRubrica
         '
         'uiTabAzienda
         '
