@@ -14,12 +14,8 @@ Partial Public Class frmMain
     '--------------------------------------------------------------------------------------
     Public RemoteIPPing As String = "http://ping.example"
 
-    ''' <summary>
-    ''' InitializeComponent creates and wires every control field declared below, and all of them
-    ''' are Nothing until it returns. Any setup code that touches a control, binding source or table
-    ''' adapter must come after this call.
-    ''' </summary>
     Public Sub New()
+        ' This call is required by the Windows Form Designer.
         InitializeComponent()
     End Sub
 
@@ -27,16 +23,10 @@ Partial Public Class frmMain
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            ' The disposing flag is False when Dispose is reached from the finalizer, and other
-            ' managed objects may already be finalized by then. So the container is disposed only
-            ' on an explicit Dispose. The components field stays Nothing when the designer has
-            ' placed no non-visual components, hence the null check.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' This call stays in Finally and runs last, so the base Form always releases its
-            ' window handle and child controls, even when disposing the container throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub
